@@ -269,11 +269,10 @@ Partial Public Class Form1
       txtTime.Text = nSeconds & " seconds"
     Else
       nMinutes = nSeconds \ 60
-      nSeconds = nSeconds - nMinutes * 60
       If nMinutes = 1 Then
-        txtTime.Text = "1 minute, " & nSeconds & " seconds"
+        txtTime.Text = "1 minute, " & nSeconds Mod 60 & " seconds"
       Else
-        txtTime.Text = nMinutes & " minutes, " & nSeconds & " seconds"
+        txtTime.Text = nMinutes & " minutes, " & nSeconds Mod 60 & " seconds"
       End If
     End If
 

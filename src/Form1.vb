@@ -36,6 +36,21 @@ Partial Public Class Form1
     Private Shared nDec As Int16 = 0
     Private Shared iError As Int16
     Private Shared iDebug As Int16 = 0
+    Private Shared iEnd As Long
+    Private Shared iTime As Long
+    Private Shared nMinutes As Long
+    Private Shared minValue As Int64
+    Private Shared maxValue As Int64
+    Private Shared randValue1 As Double
+    Private Shared randValue2 As Double
+    Private Shared numAttempted As Int16
+    Private Shared numCorrect As Int16
+    Private Shared numIncorrect As Int16
+    Private Shared numAttempted_10 As Int16
+    Private Shared numCorrect_10 As Int16
+    Private Shared numIncorrect_10 As Int16
+    Private Shared pctCorrect As Single
+    Private Shared pctCorrect_10 As Single
 
     Public Const DEFAULT_MARGIN_TOP As Single = 0.3
 
@@ -230,5 +245,27 @@ Partial Public Class Form1
             End If
         End If
 
+    End Sub
+    Private Sub ResetScore()
+        numAttempted = 0
+        numCorrect = 0
+        numIncorrect = 0
+        numAttempted_10 = 0
+        numCorrect_10 = 0
+        numIncorrect_10 = 0
+        pctCorrect = 0
+        pctCorrect_10 = 0
+        nSeconds = 0
+        ' Panel2's text boxes are the results of both columns and the time.
+        For Each ctl As Control In Panel2.Controls
+            If TypeOf ctl Is TextBox Then ctl.Text = ""
+        Next
+    End Sub
+    Private Sub ResetFonts()
+        For Each ctl As Control In pnlProblems.Controls
+            If (TypeOf ctl Is Label Or TypeOf ctl Is TextBox) And ctl.Tag >= 10 And ctl.Tag <= 50 Then
+                ctl.Font = Output_Font14
+            End If
+        Next
     End Sub
 End Class

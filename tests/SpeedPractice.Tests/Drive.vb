@@ -1,0 +1,52 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Drives Form1 as a user does: its buttons, its boxes and the dialogs its buttons open.
+Module Drive
+    Function Open() As Form1
+        Dim form As New Form1
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    ' Clicks the button; each dialog the click opens is handed to handle, or closed, and its caption kept.
+    Function Click(form As Form, button As Button, Optional handle As Action(Of Form) = Nothing) As List(Of String)
+        Dim captions As New List(Of String)
+        Dim seen As New HashSet(Of Form)
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick,
+            Sub()
+                For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If dialog IsNot form AndAlso seen.Add(dialog) Then
+                        captions.Add(dialog.Text)
+                        If handle Is Nothing Then dialog.Close() Else handle(dialog)
+                    End If
+                Next
+            End Sub
+        closer.Start()
+        button.PerformClick()
+        closer.Stop()
+        Application.DoEvents()
+        Return captions
+    End Function
+
+    Function Begin(form As Form1, operation As Integer, lowest As String, highest As String) As List(Of String)
+        form.cboOperation.SelectedIndex = operation
+        form.txtMin.Text = lowest
+        form.txtMax.Text = highest
+        Return Click(form, form.btnBegin)
+    End Function
+
+    ' The problem control with this tag: 10+k top, 20+k bottom, 30+k entry, 40+k correct answer.
+    Function Tagged(form As Form1, tag As Integer) As Control
+        Return form.pnlProblems.Controls.Cast(Of Control)().First(Function(c) CStr(c.Tag) = tag.ToString())
+    End Function
+
+    ' Moves the start of the clock back, as if the set had taken that long.
+    Sub Elapse(seconds As Long)
+        Dim iBegin As FieldInfo = GetType(Form1).GetField("iBegin", BindingFlags.NonPublic Or BindingFlags.Static)
+        iBegin.SetValue(Nothing, zF.iNow() - seconds)
+    End Sub
+End Module
