@@ -246,6 +246,17 @@ Partial Public Class Form1
         End If
 
     End Sub
+    Private Sub radDecimals_Click(sender As System.Object, e As System.EventArgs) Handles radDecimals.Click
+        lblDecimals.Show()
+        cbo_NumberDecimals.Show()
+    End Sub
+    Private Sub radIntegers_Click(sender As System.Object, e As System.EventArgs) Handles radIntegers.Click
+        lblDecimals.Hide()
+        cbo_NumberDecimals.Hide()
+    End Sub
+    Private Sub btnCloseForm_Click(sender As System.Object, e As System.EventArgs) Handles btnCloseForm.Click
+        Me.Close()
+    End Sub
     Private Sub ResetScore()
         numAttempted = 0
         numCorrect = 0
