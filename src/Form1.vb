@@ -60,6 +60,8 @@ Partial Public Class Form1
     Public Shared marginRight As Single
     Public Shared marginTop As Single
     Public Shared marginBottom As Single
+    Private Shared WithEvents printDoc As PrintDocument
+    Private Shared printImage As Bitmap
 
     ''' <summary>
     ''' Each sign is built from a hexadecimal Unicode code point, so the source file holds no
@@ -256,6 +258,56 @@ Partial Public Class Form1
     End Sub
     Private Sub btnCloseForm_Click(sender As System.Object, e As System.EventArgs) Handles btnCloseForm.Click
         Me.Close()
+    End Sub
+    Private Sub btnPrint_Click(sender As System.Object, e As System.EventArgs) Handles btnPrint.Click
+        ' The picture comes from the screen, because Mono's DrawToBitmap leaves the child controls out.
+        printImage = New Bitmap(ClientSize.Width, ClientSize.Height)
+        Using g As Graphics = Graphics.FromImage(printImage)
+            g.CopyFromScreen(PointToScreen(Point.Empty), Point.Empty, ClientSize)
+        End Using
+        SetPageSettings()
+        If printDevice = 1 Then
+            printDoc.Print()
+        Else
+            ' Mono's preview draws every page upright, so a landscape page is shown on turned paper.
+            With printDoc.DefaultPageSettings
+                If .Landscape Then
+                    .PaperSize = New PaperSize(.PaperSize.PaperName, .PaperSize.Height, .PaperSize.Width)
+                    .Landscape = False
+                End If
+            End With
+            Dim preview As New PrintPreviewDialog
+            preview.Document = printDoc
+            preview.ShowDialog()
+        End If
+    End Sub
+    Private Sub btnPrintOptions_Click(sender As System.Object, e As System.EventArgs) Handles btnPrintOptions.Click
+        SetPageSettings()
+        Dim pageSetup As New PageSetupDialog
+        pageSetup.PageSettings = printDoc.DefaultPageSettings
+        If pageSetup.ShowDialog() = DialogResult.OK Then
+            printOrientation = If(pageSetup.PageSettings.Landscape, 2, 1)
+            marginLeft = pageSetup.PageSettings.Margins.Left / 100
+            marginRight = pageSetup.PageSettings.Margins.Right / 100
+            marginTop = pageSetup.PageSettings.Margins.Top / 100
+            marginBottom = pageSetup.PageSettings.Margins.Bottom / 100
+            If MessageBox.Show("Send the page straight to the printer?  Choose No to see it on the screen first.", "Print Options", _
+                               MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+                printDevice = 1
+            Else
+                printDevice = 2
+            End If
+        End If
+    End Sub
+    ' The margins are kept in inches; a page measures them in hundredths of an inch.
+    Private Sub SetPageSettings()
+        printDoc = New PrintDocument
+        printDoc.DefaultPageSettings.Landscape = (printOrientation = 2)
+        printDoc.DefaultPageSettings.Margins = New Margins(marginLeft * 100, marginRight * 100, marginTop * 100, marginBottom * 100)
+    End Sub
+    Private Shared Sub printDoc_PrintPage(sender As Object, e As PrintPageEventArgs) Handles printDoc.PrintPage
+        Dim scale As Single = Math.Min(e.MarginBounds.Width / printImage.Width, e.MarginBounds.Height / printImage.Height)
+        e.Graphics.DrawImage(printImage, e.MarginBounds.X, e.MarginBounds.Y, printImage.Width * scale, printImage.Height * scale)
     End Sub
     Private Sub ResetScore()
         numAttempted = 0

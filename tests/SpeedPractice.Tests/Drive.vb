@@ -39,6 +39,10 @@ Module Drive
         Return Click(form, form.btnBegin)
     End Function
 
+    Sub Press(dialog As Form, text As String)
+        dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = text).PerformClick()
+    End Sub
+
     ' The problem control with this tag: 10+k top, 20+k bottom, 30+k entry, 40+k correct answer.
     Function Tagged(form As Form1, tag As Integer) As Control
         Return form.pnlProblems.Controls.Cast(Of Control)().First(Function(c) CStr(c.Tag) = tag.ToString())
