@@ -48,8 +48,13 @@ Module Drive
         Return form.pnlProblems.Controls.Cast(Of Control)().First(Function(c) CStr(c.Tag) = tag.ToString())
     End Function
 
-    ' Moves the start of the clock back, as if the set had taken that long.
+    ' Moves the start of the clock back, as if the set had taken that long. It waits for a new
+    ' second first, so that the click that follows falls within the same second.
     Sub Elapse(seconds As Long)
+        Dim second As Long = zF.iNow()
+        Do While zF.iNow() = second
+            Threading.Thread.Sleep(5)
+        Loop
         Dim iBegin As FieldInfo = GetType(Form1).GetField("iBegin", BindingFlags.NonPublic Or BindingFlags.Static)
         iBegin.SetValue(Nothing, zF.iNow() - seconds)
     End Sub
