@@ -4,7 +4,16 @@ Imports System.Reflection
 
 ' Drives Form1 as a user does: its buttons, its boxes and the dialogs its buttons open.
 Module Drive
+    ' The forms, dialogs and fonts that the tests left behind are finalized while nothing draws:
+    ' Mono's finalizer thread frees a font through the same Pango that draws text, and freeing one
+    ' in the midst of drawing corrupts the heap.
+    Sub FinalizeLeftovers()
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+    End Sub
+
     Function Open() As Form1
+        FinalizeLeftovers()
         Dim form As New Form1
         form.Show()
         Application.DoEvents()
@@ -12,22 +21,25 @@ Module Drive
     End Function
 
     ' Clicks the button; each dialog the click opens is handed to handle, or closed, and its caption kept.
+    ' Mono's own "Printing" window, shown while pages are drawn and then only hidden, is left alone.
     Function Click(form As Form, button As Button, Optional handle As Action(Of Form) = Nothing) As List(Of String)
         Dim captions As New List(Of String)
         Dim seen As New HashSet(Of Form)
-        Dim closer As New Timer With {.Interval = 200}
-        AddHandler closer.Tick,
-            Sub()
-                For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If dialog IsNot form AndAlso seen.Add(dialog) Then
-                        captions.Add(dialog.Text)
-                        If handle Is Nothing Then dialog.Close() Else handle(dialog)
-                    End If
-                Next
-            End Sub
-        closer.Start()
-        button.PerformClick()
-        closer.Stop()
+        FinalizeLeftovers()
+        Using closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick,
+                Sub()
+                    For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                        If dialog IsNot form AndAlso dialog.GetType().DeclaringType IsNot GetType(PrintControllerWithStatusDialog) _
+                           AndAlso seen.Add(dialog) Then
+                            captions.Add(dialog.Text)
+                            If handle Is Nothing Then dialog.Close() Else handle(dialog)
+                        End If
+                    Next
+                End Sub
+            closer.Start()
+            button.PerformClick()
+        End Using
         Application.DoEvents()
         Return captions
     End Function

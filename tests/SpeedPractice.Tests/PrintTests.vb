@@ -71,6 +71,7 @@ Public Class PrintTests
                     End If
                 Next
             Next
+            page.Dispose()
         End Using
     End Sub
 
