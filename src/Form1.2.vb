@@ -366,13 +366,13 @@ Partial Public Class Form1
     ' The clock restarts before the new set is filled so the time covers only this set.
     iBegin = zF.iNow()
     ResetControls()
-    btnCheckAnswers.Enabled = True
     If numAttempted < numProblems Then
       FillProblems()
     End If
-    ' After a FillProblems failure the entry boxes stay hidden, because ResetControls has already
-    ' hidden them.
+    ' After a FillProblems failure the entry boxes stay hidden and Check stays disabled, because
+    ' ResetControls has already hidden and disabled them.
     If iError > 0 Then Exit Sub
+    btnCheckAnswers.Enabled = True
     For k As Int16 = 0 To 9
       For Each ctl As Control In pnlProblems.Controls    'show new fields for student answers
         If TypeOf ctl Is TextBox And ctl.Tag = 30 + k Then

@@ -1287,6 +1287,7 @@ Partial Class Form1
         '
         'cboProblems
         '
+        Me.cboProblems.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboProblems.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboProblems.FormattingEnabled = True
         Me.cboProblems.Location = New System.Drawing.Point(177, 77)
@@ -1309,6 +1310,7 @@ Partial Class Form1
         '
         'cboOperation
         '
+        Me.cboOperation.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboOperation.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboOperation.FormattingEnabled = True
         Me.cboOperation.Location = New System.Drawing.Point(177, 48)
@@ -1453,6 +1455,7 @@ Partial Class Form1
         '
         'cbo_NumberDecimals
         '
+        Me.cbo_NumberDecimals.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cbo_NumberDecimals.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbo_NumberDecimals.FormattingEnabled = True
         Me.cbo_NumberDecimals.Location = New System.Drawing.Point(279, 111)

@@ -148,7 +148,6 @@ Partial Public Class Form1
         End If
         ' Earlier colours, fonts and score are cleared before the new selections are read.
         ResetControls()
-        btnCheckAnswers.Enabled = True
         ResetFonts()
         ResetScore()
 
@@ -241,6 +240,7 @@ Partial Public Class Form1
 
 
                 'Start the time
+                btnCheckAnswers.Enabled = True
                 nSeconds = 0
                 iBegin = zF.iNow()
                 btnCloseForm.Select()

@@ -55,6 +55,12 @@ Module Drive
         dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = text).PerformClick()
     End Sub
 
+    ' Types the key where the keyboard puts it: Mono's combo box takes typing in its own edit box, if it has one.
+    Sub TypeKey(combo As ComboBox, key As Char)
+        Dim edit As Control = GetType(ComboBox).GetField("textbox_ctrl", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(combo)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(If(edit, combo), {New KeyPressEventArgs(key)})
+    End Sub
+
     ' The problem control with this tag: 10+k top, 20+k bottom, 30+k entry, 40+k correct answer.
     Function Tagged(form As Form1, tag As Integer) As Control
         Return form.pnlProblems.Controls.Cast(Of Control)().First(Function(c) CStr(c.Tag) = tag.ToString())

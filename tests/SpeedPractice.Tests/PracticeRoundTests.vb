@@ -132,6 +132,10 @@ Public Class PracticeRoundTests
                 Assert.InRange(CInt(Tagged(form, 10 + k).Text), 3, 9)
                 Assert.InRange(CInt(Tagged(form, 20 + k).Text), 3, 9)
             Next
+
+            TypeKey(form.cboOperation, ControlChars.Cr)
+            Assert.Empty(Click(form, form.btnBegin))
+            Assert.Equal("+", form.lblOp1.Text)
         End Using
     End Sub
 
