@@ -1,7 +1,6 @@
 Partial Public Class Form1
   Inherits System.Windows.Forms.Form
 
-#Region "Module Level Declarations"
   Private Sub FillProblems()
     Dim genRandValue As Random = New Random ' instantiate a random number generator   
     Dim r1 As Double = 0
@@ -434,5 +433,4 @@ Partial Public Class Form1
     ' Check stays disabled until a caller such as btnContinue_Click enables it.
     btnCheckAnswers.Enabled = False
   End Sub
-#End Region
 End Class
