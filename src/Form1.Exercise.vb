@@ -17,7 +17,7 @@ Partial Public Class Form1
       If iDebug > 0 Then txttest.Text += ControlChars.NewLine & "minValue = " & minValue
       If iDebug > 0 Then txttest.Text += ControlChars.NewLine & "difference = " & (maxValue - minValue)
       If iDebug > 0 Then txttest.Text += ControlChars.NewLine & "range = " & range
-      Dim result As DialogResult = MessageBox.Show( _
+      MessageBox.Show( _
                                "The numbers you are trying to use are too large for the program. The program will now terminate. You may want to reset the program before proceeding. If the problem persists, close the program and reopen it; also, please notify Alex of the problem", _
                                "Maximum Numerical Values Exceeded", MessageBoxButtons.OK, _
                                MessageBoxIcon.Error)
@@ -43,7 +43,7 @@ Partial Public Class Form1
         If iDebug > 0 Then txttest.Text += ControlChars.NewLine & "minValue = " & minValue
         If iDebug > 0 Then txttest.Text += ControlChars.NewLine & "difference = " & (maxValue - minValue)
         If iDebug > 0 Then txttest.Text += ControlChars.NewLine & "range = " & range
-        Dim result As DialogResult = MessageBox.Show( _
+        MessageBox.Show( _
                                  "The numbers you are trying to use are too large for the program. The program will now terminate. You may want to reset the program before proceeding. If the problem persists, close the program and reopen it; also, please notify Alex of the problem", _
                                  "Maximum Numerical Values Exceeded", MessageBoxButtons.OK, _
                                  MessageBoxIcon.Error)
@@ -137,7 +137,7 @@ Partial Public Class Form1
         Else
           ' This aborts before any problem text is written. iError = 1 keeps btnContinue_Click
           ' from showing the entry boxes.
-          Dim result As DialogResult = MessageBox.Show( _
+          MessageBox.Show( _
               "These operations require the display of " & maxCharsInput & " characters in an input box. The program cannot display more than 12 characters in any input box. The program will now terminate. You may want to reset the program before proceeding.", "Maximum Space Allowance Exceeded", MessageBoxButtons.OK, MessageBoxIcon.Error)
           iError = 1
           btnReset.Select()
@@ -156,7 +156,7 @@ Partial Public Class Form1
         ElseIf maxCharsAnswer <= 17 Then
           ctl.Font = Output_Font8
         Else
-          Dim result As DialogResult = MessageBox.Show( _
+          MessageBox.Show( _
               "The results of these operations require the display of " & maxCharsAnswer & " characters in an output box . The program cannot display more than 17 characters in any output box. The program will now terminate. You may want to reset the program before proceeding.", "Maximum Space Allowance Exceeded", MessageBoxButtons.OK, MessageBoxIcon.Error)
           iError = 1
           btnReset.Select()
@@ -184,34 +184,34 @@ Partial Public Class Form1
     iError = 0
     If txtMin.Text.Length = 0 Then
       iError = 1
-      Dim result As DialogResult = MessageBox.Show("Please select a minimum value for the exercise.", "Missing parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+      MessageBox.Show("Please select a minimum value for the exercise.", "Missing parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
       txtMin.Select()
     ElseIf txtMin.Text.Substring(0, 1) = "E" Then
       iError = 1
-      Dim result As DialogResult = MessageBox.Show("Please select a minimum value for the exercise.", "Missing parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+      MessageBox.Show("Please select a minimum value for the exercise.", "Missing parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
       txtMin.Select()
     Else
       Try
         zF.ReadInteger(minValue, txtMin)
       Catch ex As Exception
         iError = 1
-        Dim result As DialogResult = MessageBox.Show("At least one parameter is missing or not valid.  Please re-enter the parameters of your simulation.", "Invalid parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        MessageBox.Show("At least one parameter is missing or not valid.  Please re-enter the parameters of your simulation.", "Invalid parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Exit Sub
       End Try
       If txtMax.Text.Length = 0 Then
         iError = 1
-        Dim result As DialogResult = MessageBox.Show("Please select a maximum value for the exercise.", "Missing parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        MessageBox.Show("Please select a maximum value for the exercise.", "Missing parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
         txtMax.Select()
       ElseIf txtMax.Text.Substring(0, 1) = "E" Then
         iError = 1
-        Dim result As DialogResult = MessageBox.Show("Please select a maximum value for the exercise.", "Missing parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        MessageBox.Show("Please select a maximum value for the exercise.", "Missing parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
         txtMax.Select()
       Else
         Try
           zF.ReadInteger(maxValue, txtMax)
         Catch ex As Exception
           iError = 1
-          Dim result As DialogResult = MessageBox.Show("At least one parameter is missing or not valid.  Please re-enter the parameters of your simulation.", "Invalid parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
+          MessageBox.Show("At least one parameter is missing or not valid.  Please re-enter the parameters of your simulation.", "Invalid parameter", MessageBoxButtons.OK, MessageBoxIcon.Error)
           Exit Sub
         End Try
         ' The swap keeps min <= max so the range in FillProblems is never negative.

@@ -213,7 +213,7 @@ Partial Public Class Form1
                 If opIndex = 2 And nDec > 0 Then
                     ' The message box is modal, so the clock below starts only after the user
                     ' closes it, as the message text says.
-                    Dim result As DialogResult = MessageBox.Show("For multiplication exercises, provide the exact answer.  Do not round your " _
+                    MessageBox.Show("For multiplication exercises, provide the exact answer.  Do not round your " _
                                                                  & "answer.  Timing will begin when you click on the ""Okay"" button", "Multiplication", _
                                                                  MessageBoxButtons.OK, _
                                                                  MessageBoxIcon.Asterisk)
@@ -221,7 +221,7 @@ Partial Public Class Form1
                 ElseIf opIndex = 3 And nDec = 1 Then
                     ' One decimal place has its own branch so the message reads "place" rather
                     ' than "places".
-                    Dim result As DialogResult = MessageBox.Show("For division exercises, provide the answer to at least 1 decimal place.  " & _
+                    MessageBox.Show("For division exercises, provide the answer to at least 1 decimal place.  " & _
                                                                  "Timing will begin when you click on the ""Okay"" button" _
                                                                  , "Division", _
                                                                  MessageBoxButtons.OK, _
@@ -229,7 +229,7 @@ Partial Public Class Form1
 
 
                 ElseIf opIndex = 3 And nDec > 0 Then
-                    Dim result As DialogResult = MessageBox.Show("For division exercises, provide the answer to at least " & nDec & " decimal places.  " & _
+                    MessageBox.Show("For division exercises, provide the answer to at least " & nDec & " decimal places.  " & _
                                                                  "Timing will begin when you click on the ""Okay"" button" _
                                                                  , "Division", _
                                                                  MessageBoxButtons.OK, _
