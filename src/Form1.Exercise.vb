@@ -54,8 +54,7 @@ Partial Public Class Form1
       randValue1 = r1 / (10 ^ nDec)
       If iDebug > 0 Then txttest.Text += ControlChars.NewLine & ControlChars.NewLine & "r1 = " & r1 & "     rV1 = " & randValue1
       If opIndex = 3 Then   ' if it will be division, don't allow divide by 0
-        ' Nothing for a Double is 0, so this redraws the divisor until it is nonzero.
-        Do Until r2 <> Nothing
+        Do Until r2 <> 0
           r2 = minValue * 10 ^ nDec + genRandValue.Next(range)
           If iDebug > 0 Then txttest.Text += ControlChars.NewLine & "r2 = 0"
         Loop
@@ -243,7 +242,7 @@ Partial Public Class Form1
     txtIncorrect_10.Text = numIncorrect_10.ToString
     ' numAttempted_10 is always 10 here, so there is no division by zero. For example, 7 correct
     ' gives 70.0 %.
-    pctCorrect_10 = CSng(100 * numCorrect_10) / numAttempted_10
+    pctCorrect_10 = 100 * numCorrect_10 / numAttempted_10
     txtPercentCorrect_10.Text = zF.RF(pctCorrect_10, 1) & " %"
 
     ' The per-set counters are zeroed after display so the next set's ReadAnswers starts from
@@ -258,7 +257,7 @@ Partial Public Class Form1
     txtIncorrect.Text = numIncorrect.ToString
 
     ' numAttempted is at least 10 here, because it was incremented above.
-    pctCorrect = CSng(100 * numCorrect) / numAttempted
+    pctCorrect = 100 * numCorrect / numAttempted
     txtPercentCorrect.Text = zF.RF(pctCorrect, 1) & " %"
 
     btnCheckAnswers.Hide()
