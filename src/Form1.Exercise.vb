@@ -102,17 +102,17 @@ Partial Public Class Form1
       ' together the problem was just written to start with the larger of the 2 randValues as the topNum and the smaller one as the botNum.  So
       ' when determining how many characters are needed in the output box we need to check with size the resulting answerCorrect() number is
 
-      Dim iRF As Int16  ' iRF stands for "integer" form of resulting factor
+      Dim answerChars As Int16
       ' These decimal places must match the ones ReadAnswers uses to show the correct answer, or
       ' the font chosen below may not fit that text.
       If opIndex < 2 Then
-        iRF = zF.RF(answerCorrect(k), nDec).Length    ' resulting factor is rounded to the same number of decimal places as primary factors for addition & subtraction
+        answerChars = zF.RF(answerCorrect(k), nDec).Length    ' resulting factor is rounded to the same number of decimal places as primary factors for addition & subtraction
       ElseIf opIndex = 2 Then
-        iRF = zF.RF(answerCorrect(k), 2 * nDec).Length   ' resulting factor is rounded to 2 times the number of decimal places for multiplication
+        answerChars = zF.RF(answerCorrect(k), 2 * nDec).Length   ' resulting factor is rounded to 2 times the number of decimal places for multiplication
       Else
-        iRF = zF.RF(answerCorrect(k), nDec).Length  ' resulting factor is rounded to the same number of decimal places as primary factors for division
+        answerChars = zF.RF(answerCorrect(k), nDec).Length  ' resulting factor is rounded to the same number of decimal places as primary factors for division
       End If
-      maxCharsAnswer = Math.Max(maxCharsAnswer, iRF)
+      maxCharsAnswer = Math.Max(maxCharsAnswer, answerChars)
 
       k += 1
     Loop
